@@ -86,7 +86,7 @@ static int open_mountinfo(int (*real_open)(const char *, int, ...), const char *
 static int open_with(const char *name, const char *path, int flags, va_list args)
 {
     int (*real_open)(const char *, int, ...) = dlsym(RTLD_NEXT, name);
-    mode_t mode = (flags & (O_CREAT | O_TMPFILE)) ? va_arg(args, mode_t) : 0;
+    mode_t mode = ((flags & O_CREAT) || (flags & O_TMPFILE) == O_TMPFILE) ? va_arg(args, mode_t) : 0;
     if (path && strcmp(path, "/proc/self/mountinfo") == 0)
         return open_mountinfo(real_open, path, flags);
     return real_open(path, flags, mode);
@@ -110,17 +110,12 @@ int open64(const char *path, int flags, ...)
     return fd;
 }
 
-static void fill_cd(struct statfs *buffer)
-{
-    memset(buffer, 0, sizeof *buffer);
-    buffer->f_type = ISO9660_TYPE;
-    buffer->f_bsize = 2048;
-}
+#define FILL_CD(buffer) (memset(buffer, 0, sizeof *(buffer)), (buffer)->f_type = ISO9660_TYPE, (buffer)->f_bsize = 2048)
 
 int statfs(const char *path, struct statfs *buffer)
 {
     if (is_drive_root(path)) {
-        fill_cd(buffer);
+        FILL_CD(buffer);
         return 0;
     }
     int (*real)(const char *, struct statfs *) = dlsym(RTLD_NEXT, "statfs");
@@ -130,7 +125,7 @@ int statfs(const char *path, struct statfs *buffer)
 int statfs64(const char *path, struct statfs64 *buffer)
 {
     if (is_drive_root(path)) {
-        fill_cd((struct statfs *)buffer);
+        FILL_CD(buffer);
         return 0;
     }
     int (*real)(const char *, struct statfs64 *) = dlsym(RTLD_NEXT, "statfs64");
