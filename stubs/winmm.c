@@ -55,10 +55,10 @@ static int drive_letters(char letters[27])
 static int is_drive_root(const char *path)
 {
     char letters[27];
-    if (!path || path[1] != ':' || path[2] != '\\' || path[3] != 0)
+    if (!path || path[0] == 0 || path[1] != ':' || path[2] != '\\' || path[3] != 0)
         return 0;
     drive_letters(letters);
-    return path[0] != 0 && strchr(letters, path[0]) != NULL;
+    return strchr(letters, path[0]) != NULL;
 }
 
 /* The real mountinfo followed by one line per drive, in an anonymous file. */
