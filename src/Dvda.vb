@@ -1,6 +1,6 @@
 Public Class Dvda
 
-    Public Declare Function MciSendString Lib "winmm.dll" Alias "mciSendStringA" (ByVal lpstrCommand As String, ByVal lpstrReturnString As String, ByVal uReturnLength As Long, ByVal hwndCallback As Long) As Long
+    Public Declare Function MciSendString Lib "winmm.dll" Alias "mciSendStringA" (ByVal lpstrCommand As String, ByVal lpstrReturnString As String, ByVal uReturnLength As Integer, ByVal hwndCallback As IntPtr) As Integer
     Private Const SupportedCDDrives As Byte = 3
     Private Const NoiseFactor As Byte = 8
     Private Const Secondary As Byte = 11

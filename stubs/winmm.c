@@ -133,7 +133,7 @@ int statfs64(const char *path, struct statfs64 *buffer)
 }
 
 /* As the program declares it: lpstrReturnString is not written (the caller gives length 0). */
-long mciSendStringA(const char *command, char *returned, long returnLength, long callback)
+unsigned int mciSendStringA(const char *command, char *returned, unsigned int returnLength, void *callback)
 {
     char drive = 0, state[16] = "", letters[27], path[4096];
     int used = 0;
