@@ -81,8 +81,6 @@ Public Class Dvda
         MakeLogEntry("DVDA Initialized")
         MakeLogEntry("Detected " & My.Computer.Info.OSFullName & " " & Environment.OSVersion.ServicePack.ToString)
         DetectCD()
-        ' Must come after DetectCD, because registration depends on CDDrivesFound.
-        ToggleHotKeys(True)
 
         ' Setting CheckBox1 here raises CheckedChanged, which writes the same value back to the
         ' settings.
@@ -98,6 +96,9 @@ Public Class Dvda
                 NotifyIcon.Visible = True
             End If
         End If
+        ' Must come after DetectCD, because registration depends on CDDrivesFound, and after
+        ' ShowInTaskbar is set, because changing it recreates the window handle.
+        ToggleHotKeys(True)
 
         CheckBox3.Checked = My.Settings.AlwaysInTray
         CheckBox2.Checked = My.Settings.AlwaysOnTop
@@ -154,7 +155,9 @@ Public Class Dvda
         ' When the window is restored, the tray icon follows the "Remain in system tray" setting.
         NotifyIcon.Visible = My.Settings.AlwaysInTray
         TSPopen.Text = "Minimize Doctor Tray"
-        ShowInTaskbar = True
+        ' After a minimized start ShowInTaskbar is False, and turning it on recreates the window
+        ' handle, so the hotkeys are released from the old handle and registered on the new one.
+        If Not ShowInTaskbar Then ToggleHotKeys(False) : ShowInTaskbar = True : ToggleHotKeys(True)
         WindowState = FormWindowState.Normal
         Show()
         Focus()
