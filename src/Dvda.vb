@@ -29,27 +29,26 @@ Public Class Dvda
     ''' </summary>
     Private Function SDEC(ByVal Input As String) As String
         Dim Pass As Byte
-        Const kEy As Byte = 16
-        Const NoRmO As Byte = 11
-        Dim wRk As String = Input
-        Dim OuT As String = ""
+        Const Key As Byte = 16
+        Const Offset As Byte = 11
+        Dim Work As String = Input
+        Dim Output As String = ""
         ' The last character carries the period. A last code of 40 gives 40 - 16 - 11 = 13, and
         ' that character is not part of the output.
-        Dim Lfek As Integer = Asc(wRk.Chars(wRk.Length - 1)) - kEy - NoRmO : Dim Typt As Integer
-        For Typt = 0 To wRk.Length - 2
+        Dim Period As Integer = Asc(Work.Chars(Work.Length - 1)) - Key - Offset : Dim Index As Integer
+        For Index = 0 To Work.Length - 2
             ' Mod binds tighter than + and -. A character at index 5 with period 13 becomes its
             ' code - 5 + 11.
-            OuT += Chr(Asc(wRk.Chars(Typt)) - Typt Mod Lfek + NoRmO)
+            Output += Chr(Asc(Work.Chars(Index)) - Index Mod Period + Offset)
         Next
-        wRk = OuT : OuT = "" : Pass = 0
+        Work = Output : Output = "" : Pass = 0
         ' Gives one output character per block of eight. The loop bound goes through CInt, which
         ' rounds, so the input length is expected to suit that.
-        For Typt = 0 To CInt(wRk.Length / NoiseFactor - 1)
-            OuT += wRk.Chars((Typt * NoiseFactor) + Pass)
+        For Index = 0 To CInt(Work.Length / NoiseFactor - 1)
+            Output += Work.Chars((Index * NoiseFactor) + Pass)
             Pass += 1 : If Pass = NoiseFactor Then Pass = 0
         Next
-        wRk = OuT
-        Return OuT
+        Return Output
     End Function
 #End Region
 
@@ -76,8 +75,8 @@ Public Class Dvda
 
     Private Sub DVDA_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
 
-        WebLink.text = sdec("=.FYA@G:SaG>QGTM6Ha-2@2TYAOdW9D,<DJNZKDYYR51.dN5DUIL=Y" & ChrW(21) & "O)AJP-BDKm0*XD5@LAeB0<>;<T[e8-2M[8\+[5M0EL3TGkPMX?ZZ08""JS!")
-        AboutWebLink.Text = sdec("=EVY8M6J.^T@>W8HOMaB?7=/YRVaD2+R:92(Z;*,@K*>Na1U63Y/RR" & ChrW(21) & "AG>.D(T8HiLISSWLO-dA<N4/HUBa<QQL7V:PZ3RIU-X=CgJX;" & ChrW(28))
+        WebLink.Text = SDEC("=.FYA@G:SaG>QGTM6Ha-2@2TYAOdW9D,<DJNZKDYYR51.dN5DUIL=Y" & ChrW(21) & "O)AJP-BDKm0*XD5@LAeB0<>;<T[e8-2M[8\+[5M0EL3TGkPMX?ZZ08""JS!")
+        AboutWebLink.Text = SDEC("=EVY8M6J.^T@>W8HOMaB?7=/YRVaD2+R:92(Z;*,@K*>Na1U63Y/RR" & ChrW(21) & "AG>.D(T8HiLISSWLO-dA<N4/HUBa<QQL7V:PZ3RIU-X=CgJX;" & ChrW(28))
         MakeLogEntry("DVDA Initialized")
         MakeLogEntry("Detected " & My.Computer.Info.OSFullName & " " & Environment.OSVersion.ServicePack.ToString)
         DetectCD()
@@ -233,7 +232,7 @@ Public Class Dvda
 
     Private Sub WebLink_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles WebLink.Click, _
                                                                                                   AboutWebLink.Click
-        Process.Start(sdec("]=02=VM.@m*D@79+C9lAU7<D53>gR.MX:CI30@CJ0O;W6$70VGLJXG(4C3F=:>IopVEA\" & _
+        Process.Start(SDEC("]=02=VM.@m*D@79+C9lAU7<D53>gR.MX:CI30@CJ0O;W6$70VGLJXG(4C3F=:>IopVEA\" & _
         "NVE:oXT8F/R@P%=>A>NURL^JNGB-3Z/^DS3:A7+9e)>O[MHX-dJ?V7-;-L\dWHXMB;RIj[,<6E7]'j19" _
         & "CO7K9[d6DHD@JY>e1AVC9;/9]A5K:HA?;iEL(<OAF:$ZJQ-ASI<JeX>Y67-U[b5NGX< "))
     End Sub
@@ -436,7 +435,7 @@ Public Class Dvda
     End Sub
 
     Private Sub DonateButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DonateButton.Click
-        Process.Start(sdec("]=*E8MD_Uj)OCP.RJKk=XH6^49;h-I42ON>[l4O]PL+Y[43J>9?E,A*0<CGFV@S+l2TV/6:V/mH>B9@4G)nBY24K" _
+        Process.Start(SDEC("]=*E8MD_Uj)OCP.RJKk=XH6^49;h-I42ON>[l4O]PL+Y[43J>9?E,A*0<CGFV@S+l2TV/6:V/mH>B9@4G)nBY24K" _
                        & "=7E&N5/S4=R7i?@7E9R8;[?JS5IH=8tM15PA=T;lVTGS81V\Xb.DU:9>.G%VI]DI;<O[-TN\.2ROh31PO,[[0g" _
                        & "ZQHOWNJ8*SSCC0@.S_\81.5JXL*_Z+?.:X4O$8;@SDR*9ZBU?2<EE>b\N?5V5BAh]XMFK7.3*WORTSNN.sZET4" _
                        & "TBS9OXBM4U3:J(jHYF6?/I<[+FTS+.QCkJ?X:4T:39EQ;?3RFZ^CJ@=8B=MiY<V[/9/QT3.P/AWW.FV?.SZ:O7" _
