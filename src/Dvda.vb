@@ -63,12 +63,12 @@ Public Class Dvda
     ''' <summary>
     ''' MyLoop is a class field that other loops also use, so this must not run inside one of them.
     ''' </summary>
-    Private Sub FadeForm(ByVal GetInOrGetOut As Boolean)
+    Private Sub FadeForm(ByVal FadeIn As Boolean)
         For MyLoop = 0 To 99 Step 33
             ' MyLoop takes 0, 33, 66, 99. Fading in gives opacities 0, 0.33, 0.66, 0.99, and
             ' fading out gives 0.99, 0.66, 0.33, 0. Refresh makes each step show before the next
             ' one.
-            Opacity = (99 * BolInv(GetInOrGetOut) + ((-1) ^ BolInv(GetInOrGetOut)) * MyLoop) / 100
+            Opacity = (99 * BolInv(FadeIn) + ((-1) ^ BolInv(FadeIn)) * MyLoop) / 100
             Refresh()
         Next MyLoop
     End Sub
@@ -150,7 +150,7 @@ Public Class Dvda
         Minimized = True
     End Sub
 
-    Private Sub Maximize()
+    Private Sub RestoreFromTray()
         ' When the window is restored, the tray icon follows the "Remain in system tray" setting.
         NotifyIcon.Visible = My.Settings.AlwaysInTray
         TSPopen.Text = "Minimize Doctor Tray"
@@ -262,7 +262,7 @@ Public Class Dvda
     End Sub
 
     Private Sub NotifyIcon_MouseDoubleClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles NotifyIcon.MouseDoubleClick
-        If Minimized Then Maximize() Else MinimizeToTray()
+        If Minimized Then RestoreFromTray() Else MinimizeToTray()
     End Sub
 
     ''' <summary>
@@ -357,10 +357,10 @@ Public Class Dvda
 
     ''' <summary>
     ''' Colours a slot's alt/ctrl/shift labels: DimGray when the bit is clear, DodgerBlue when it is
-    ''' set. Process is a slot number from 1 to 6.
+    ''' set. Slot is a number from 1 to 6.
     ''' </summary>
-    Private Sub DoMods(ByRef Process As Byte)
-        Select Case Process
+    Private Sub DoMods(ByRef Slot As Byte)
+        Select Case Slot
             Case 1
                 D1P1M1.ForeColor = ColorScheme(Bol(My.Settings.Hotkey1Mod And 1))
                 D1P1M2.ForeColor = ColorScheme(Bol(My.Settings.Hotkey1Mod And 2))
@@ -467,7 +467,7 @@ Public Class Dvda
     ''' Bound to MouseHover, so the smile shows only after the hover delay, not as soon as the
     ''' pointer enters.
     ''' </summary>
-    Private Sub TitleArea_MouseEnter(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TitleArea.MouseHover
+    Private Sub TitleArea_MouseHover(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TitleArea.MouseHover
         TitleSmile.Visible = True
     End Sub
 
@@ -477,26 +477,26 @@ Public Class Dvda
 
     Private Sub TSPabout_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TSPabout.Click
         TabControl.SelectedTab = AboutTab
-        If Minimized Then Maximize()
+        If Minimized Then RestoreFromTray()
     End Sub
 
     Private Sub TSPdrive1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TSPdrive1.Click
         TabControl.SelectedTab = Drive1
-        If Minimized Then Maximize()
+        If Minimized Then RestoreFromTray()
     End Sub
 
     Private Sub TSPdrive2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TSPdrive2.Click
         TabControl.SelectedTab = Drive2
-        If Minimized Then Maximize()
+        If Minimized Then RestoreFromTray()
     End Sub
 
     Private Sub TSPdrive3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TSPdrive3.Click
         TabControl.SelectedTab = Drive3
-        If Minimized Then Maximize()
+        If Minimized Then RestoreFromTray()
     End Sub
 
     Private Sub TSPopen_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TSPopen.Click
-        If Minimized Then Maximize() Else MinimizeToTray()
+        If Minimized Then RestoreFromTray() Else MinimizeToTray()
     End Sub
 
     Private Sub TSPexit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TSPexit.Click
@@ -580,7 +580,7 @@ Public Class Dvda
     ''' lone modifier is ignored, so a combination is recorded when its main key is let go while the
     ''' modifiers are still held.
     ''' </summary>
-    Private Sub DVDA_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles MyBase.KeyUp
+    Private Sub DVDA_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles MyBase.KeyUp
         If KeyDetectionInProgress And (e.KeyCode <> Windows.Forms.Keys.LWin) And (e.KeyCode <> Windows.Forms.Keys.RWin) _
                                    And (e.KeyCode <> Windows.Forms.Keys.Return) And (e.KeyCode <> Windows.Forms.Keys.Apps) _
                                    And (e.KeyCode <> Windows.Forms.Keys.ControlKey) And (e.KeyCode <> Windows.Forms.Keys.Menu) _
