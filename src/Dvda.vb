@@ -186,7 +186,7 @@ Public Class Dvda
 
         ' Tabs are removed from the highest index down, so the indexes still to be removed stay
         ' valid.
-        If CDDrivesFound < 3 Then
+        If CDDrivesFound < SupportedCDDrives Then
             TabControl.TabPages.Remove(TabControl.TabPages.Item(2))
             ContextMenu.Items.Remove(TSPdrive3)
         End If
@@ -199,7 +199,7 @@ Public Class Dvda
         If CDDrivesFound < 1 Then
             TabControl.TabPages.Remove(TabControl.TabPages.Item(0))
             ContextMenu.Items.Remove(TSPdrive1)
-            MakeLogEntry(String.Format("DVDA was unable to find a compatible drive"))
+            MakeLogEntry("DVDA was unable to find a compatible drive")
         Else
             ' The error tab follows the drive tabs. Once the unused drive tabs are gone it sits at
             ' index CDDrivesFound, for example index 2 with two drives, and is removed only when a
@@ -521,7 +521,7 @@ Public Class Dvda
             KeyDetectionInProgress = 1
             ' All hotkeys are released while a key is being captured, so the pressed combination
             ' reaches this form instead of opening or closing a tray. KeyUp re-registers them.
-            ToggleHotKeys(0)
+            ToggleHotKeys(False)
         End If
     End Sub
 
@@ -531,7 +531,7 @@ Public Class Dvda
             DoMods(2)
             D1CB2.Text = "?"
             KeyDetectionInProgress = 2
-            ToggleHotKeys(0)
+            ToggleHotKeys(False)
         End If
     End Sub
 
@@ -541,7 +541,7 @@ Public Class Dvda
             DoMods(3)
             D2CB1.Text = "?"
             KeyDetectionInProgress = 3
-            ToggleHotKeys(0)
+            ToggleHotKeys(False)
         End If
     End Sub
 
@@ -551,7 +551,7 @@ Public Class Dvda
             DoMods(4)
             D2CB2.Text = "?"
             KeyDetectionInProgress = 4
-            ToggleHotKeys(0)
+            ToggleHotKeys(False)
         End If
     End Sub
 
@@ -561,7 +561,7 @@ Public Class Dvda
             DoMods(5)
             D3CB1.Text = "?"
             KeyDetectionInProgress = 5
-            ToggleHotKeys(0)
+            ToggleHotKeys(False)
         End If
     End Sub
 
@@ -571,7 +571,7 @@ Public Class Dvda
             DoMods(6)
             D3CB2.Text = "?"
             KeyDetectionInProgress = 6
-            ToggleHotKeys(0)
+            ToggleHotKeys(False)
         End If
     End Sub
 
